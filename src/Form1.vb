@@ -474,12 +474,12 @@ Public Class Form1
         m4.Close()
         m5.Close()
         m6.Close()
-        File.Delete("C:\Program Files\Radio Smart\data\tmpnames.smr")
-        File.Delete("C:\Program Files\Radio Smart\data\tmpstates.smr")
-        File.Delete("C:\Program Files\Radio Smart\data\tmpurls.smr")
-        File.Delete("C:\Program Files\Radio Smart\data\tmplinks.smr")
-        File.Delete("C:\Program Files\Radio Smart\data\tmpennames.smr")
-        File.Delete("C:\Program Files\Radio Smart\data\tmpenstates.smr")
+        Kill("C:\Program Files\Radio Smart\data\tmpnames.smr")
+        Kill("C:\Program Files\Radio Smart\data\tmpstates.smr")
+        Kill("C:\Program Files\Radio Smart\data\tmpurls.smr")
+        Kill("C:\Program Files\Radio Smart\data\tmplinks.smr")
+        Kill("C:\Program Files\Radio Smart\data\tmpennames.smr")
+        Kill("C:\Program Files\Radio Smart\data\tmpenstates.smr")
 q:
         If Button10.Text = "Switch to English" Then
             Button11.Text = "تحديث الإذاعات"
