@@ -380,6 +380,12 @@ Public Class Form1
                 reqstr = WebRequest.Create(url & text)             'assign a url to it
                 resStream = reqstr.GetResponse.GetResponseStream      'getting a reply stream
             Catch ex As Exception
+                If Dir(savepath & "tmp*.smr") <> "" Then Kill(savepath & "tmp*.smr")    'remove the lists downloaded before the failure
+                If Button10.Text = "Switch to English" Then
+                    MsgBox("تعذر التحديث • حاول في وقت آخر", MsgBoxStyle.MsgBoxRtlReading, "تحديث")
+                Else
+                    MsgBox("Lists could not be updated • Try again later", , "Update")
+                End If
                 GoTo q
             End Try
             Dim bw As New BinaryWriter(New FileStream(savepath & text, FileMode.OpenOrCreate))  'prepara filestream
@@ -481,6 +487,7 @@ Public Class Form1
         Kill("C:\Program Files\Radio Smart\data\tmpennames.smr")
         Kill("C:\Program Files\Radio Smart\data\tmpenstates.smr")
 q:
+        reader.Close()
         If Button10.Text = "Switch to English" Then
             Button11.Text = "تحديث الإذاعات"
         Else
